@@ -1,0 +1,99 @@
+Imports System
+Imports System.IO
+Imports Microsoft.VisualBasic.FileIO
+Imports System.Drawing.Imaging
+Public Class Form1
+
+    Private Sub Label6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblopenicon.Click, picopenicon.Click
+        If openicon.ShowDialog() = DialogResult.OK Then
+            Dim g As Integer
+            ' Label4 is a hidden counter, and its text must stay numeric because it is converted
+            ' to an Integer here. Opening a third picture makes it "3", so the temp file is
+            ' image3.bmp.
+            g = Label4.Text + 1
+            Label4.Text = g
+            pic1.Image = Image.FromFile(openicon.FileName)
+
+        End If
+    End Sub
+
+    Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblconvertimage.Click, picconvertimage.Click
+        If saveicon.ShowDialog() = DialogResult.OK Then
+            ' The picture passes through a BMP in the temp folder, with one file name for each
+            ' opened picture.
+            pic1.Image.Save(My.Computer.FileSystem.SpecialDirectories.MyPictures & "/AlveVexTemp/image" + Label4.Text + ".bmp", ImageFormat.Bmp)
+            pic1.Image = Image.FromFile(My.Computer.FileSystem.SpecialDirectories.MyPictures & "/AlveVexTemp/image" + Label4.Text + ".bmp")
+            ' Save without a format argument uses the image's own format, which after the reload
+            ' above is BMP.
+            pic1.Image.Save(saveicon.FileName)
+            ' Reloaded so the main box shows the file as written.
+            pic1.Image = Image.FromFile(saveicon.FileName)
+
+        End If
+    End Sub
+
+    Private Sub Label3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        pic1.Image = My.Computer.Clipboard.GetImage
+    End Sub
+
+    Private Sub PictureBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        pic1.Image = My.Computer.Clipboard.GetImage
+    End Sub
+
+    Private Sub Label2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label2.Click, PictureBox1.Click
+        help.Show()
+    End Sub
+
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        If My.Computer.FileSystem.DirectoryExists(My.Computer.FileSystem.SpecialDirectories.MyPictures & "/AlveVexTemp") Then
+            My.Computer.FileSystem.DeleteDirectory(My.Computer.FileSystem.SpecialDirectories.MyPictures & "/AlveVexTemp", DeleteDirectoryOption.DeleteAllContents)
+        End If
+        ' Recreated empty on every load, so the Label4 counter restarting at "0" never meets a
+        ' temp file left from an earlier run.
+        My.Computer.FileSystem.CreateDirectory(My.Computer.FileSystem.SpecialDirectories.MyPictures & "/AlveVexTemp")
+
+    End Sub
+
+    Private Sub Label12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        iconcustomsize.Show()
+    End Sub
+
+    Private Sub Form1_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        start.Close()
+        register.Close()
+    End Sub
+
+    Private Sub lblopenimage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblopenimage.Click, picopenimage.Click
+        If openpic.ShowDialog() = DialogResult.OK Then
+            Dim g As Integer
+            g = Label4.Text + 1
+            Label4.Text = g
+            ' Each box loads its own copy, and the previews stretch it to their fixed sizes of 16
+            ' to 96 pixels.
+            pic1.Image = Image.FromFile(openpic.FileName.ToString)
+            pic16.Image = Image.FromFile(openpic.FileName.ToString)
+            pic24.Image = Image.FromFile(openpic.FileName.ToString)
+            pic32.Image = Image.FromFile(openpic.FileName.ToString)
+            pic48.Image = Image.FromFile(openpic.FileName.ToString)
+            pic64.Image = Image.FromFile(openpic.FileName.ToString)
+            pic96.Image = Image.FromFile(openpic.FileName.ToString)
+
+        End If
+    End Sub
+
+    Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label1.Click, PictureBox2.Click
+        start.Show()
+    End Sub
+
+    Private Sub picconverticon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblconverticon.Click, picconverticon.Click
+        If savepic.ShowDialog() = DialogResult.OK Then
+            ' Same round trip through a temp BMP as the conversion to an image.
+            pic1.Image.Save(My.Computer.FileSystem.SpecialDirectories.MyPictures & "/AlveVexTemp/image" + Label4.Text + ".bmp", ImageFormat.Bmp)
+            pic1.Image = Image.FromFile(My.Computer.FileSystem.SpecialDirectories.MyPictures & "/AlveVexTemp/image" + Label4.Text + ".bmp")
+            pic1.Image.Save(savepic.FileName)
+            pic1.Image = Image.FromFile(savepic.FileName)
+
+        End If
+    End Sub
+
+End Class

@@ -1,0 +1,3 @@
+Public Class iconcustomsize
+
+End Class

@@ -1,0 +1,3 @@
+Public Class register
+
+End Class

@@ -1,29 +1,10 @@
 Imports System.IO
-Imports System.Reflection
 Imports System.Windows.Forms
 Imports Xunit
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Public Class FormsTests
-
-    Private Shared ReadOnly Property Forms As Global.AlveVex.My.MyProject.MyForms
-        Get
-            Return Global.AlveVex.My.MyProject.Forms
-        End Get
-    End Property
-
-    ' Raises the control's Click event as a user's click does.
-    Private Shared Sub Click(ByVal control As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, New Object() {EventArgs.Empty})
-        Application.DoEvents()
-    End Sub
-
-    Private Shared Function ShownForm1() As Global.AlveVex.Form1
-        Forms.Form1.Show()
-        Application.DoEvents()
-        Return Forms.Form1
-    End Function
 
     <Fact>
     Public Sub LoadRecreatesTheTempFolderEmpty()

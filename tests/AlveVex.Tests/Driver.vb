@@ -17,6 +17,9 @@ Module Driver
         Application.DoEvents()
     End Sub
 
+    ' The folder that Form1 empties on load and converts through.
+    Public ReadOnly TempFolder As String = My.Computer.FileSystem.SpecialDirectories.MyPictures & "/AlveVexTemp"
+
     Public Function ShownForm1() As Global.AlveVex.Form1
         Forms.Form1.Show()
         Application.DoEvents()

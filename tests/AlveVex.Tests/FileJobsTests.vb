@@ -28,7 +28,7 @@ Public Class FileJobsTests
     End Sub
 
     Private Shared Function TempBmp(ByVal main As Global.AlveVex.Form1) As String
-        Return My.Computer.FileSystem.SpecialDirectories.MyPictures & "/AlveVexTemp/image" & main.Label4.Text & ".bmp"
+        Return TempFolder & "/image" & main.Label4.Text & ".bmp"
     End Function
 
     ' The file holds BMP data whatever its name's extension, with the size of the picture.

@@ -8,13 +8,12 @@ Public Class FormsTests
 
     <Fact>
     Public Sub LoadRecreatesTheTempFolderEmpty()
-        Dim temp As String = My.Computer.FileSystem.SpecialDirectories.MyPictures & "/AlveVexTemp"
-        Directory.CreateDirectory(temp)
-        File.WriteAllText(temp & "/image1.bmp", "left from an earlier run")
+        Directory.CreateDirectory(TempFolder)
+        File.WriteAllText(TempFolder & "/image1.bmp", "left from an earlier run")
         Forms.Form1.Close()
         ShownForm1()
-        Assert.True(Directory.Exists(temp))
-        Assert.Empty(Directory.GetFileSystemEntries(temp))
+        Assert.True(Directory.Exists(TempFolder))
+        Assert.Empty(Directory.GetFileSystemEntries(TempFolder))
     End Sub
 
     <Theory>

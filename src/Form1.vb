@@ -23,9 +23,14 @@ Public Class Form1
             ' opened picture.
             pic1.Image.Save(My.Computer.FileSystem.SpecialDirectories.MyPictures & "/AlveVexTemp/image" + Label4.Text + ".bmp", ImageFormat.Bmp)
             pic1.Image = Image.FromFile(My.Computer.FileSystem.SpecialDirectories.MyPictures & "/AlveVexTemp/image" + Label4.Text + ".bmp")
-            ' Save without a format argument uses the image's own format, which after the reload
-            ' above is BMP.
-            pic1.Image.Save(saveicon.FileName)
+            ' The file name's extension picks the format. A metafile has no encoder, so .emf and
+            ' .wmf keep the image's own format, which after the reload above is BMP.
+            Select Case Path.GetExtension(saveicon.FileName).ToLower()
+                Case ".gif" : pic1.Image.Save(saveicon.FileName, ImageFormat.Gif)
+                Case ".jpg", ".jpeg" : pic1.Image.Save(saveicon.FileName, ImageFormat.Jpeg)
+                Case ".png" : pic1.Image.Save(saveicon.FileName, ImageFormat.Png)
+                Case Else : pic1.Image.Save(saveicon.FileName)
+            End Select
             ' Reloaded so the main box shows the file as written.
             pic1.Image = Image.FromFile(saveicon.FileName)
 
@@ -90,7 +95,11 @@ Public Class Form1
             ' Same round trip through a temp BMP as the conversion to an image.
             pic1.Image.Save(My.Computer.FileSystem.SpecialDirectories.MyPictures & "/AlveVexTemp/image" + Label4.Text + ".bmp", ImageFormat.Bmp)
             pic1.Image = Image.FromFile(My.Computer.FileSystem.SpecialDirectories.MyPictures & "/AlveVexTemp/image" + Label4.Text + ".bmp")
-            pic1.Image.Save(savepic.FileName)
+            ' Written as an icon. An icon file gives each side in one byte, so a larger picture is
+            ' stretched to fit, as the previews stretch it.
+            Using file As New FileStream(savepic.FileName, FileMode.Create)
+                System.Drawing.Icon.FromHandle(New Bitmap(pic1.Image, Math.Min(pic1.Image.Width, 255), Math.Min(pic1.Image.Height, 255)).GetHicon()).Save(file)
+            End Using
             pic1.Image = Image.FromFile(savepic.FileName)
 
         End If

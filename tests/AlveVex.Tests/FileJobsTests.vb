@@ -31,12 +31,10 @@ Public Class FileJobsTests
         Return TempFolder & "/image" & main.Label4.Text & ".bmp"
     End Function
 
-    ' The file holds BMP data whatever its name's extension, with the size of the picture.
-    Private Shared Sub AssertBmp(ByVal file As String, ByVal size As Size)
-        Using reader As New BinaryReader(System.IO.File.OpenRead(file))
-            Assert.Equal("BM", New String(reader.ReadChars(2)))
-        End Using
+    ' The file's data, whatever its name, is in the format and has the size of the picture.
+    Private Shared Sub AssertWritten(ByVal file As String, ByVal format As ImageFormat, ByVal size As Size)
         Using written As Image = Image.FromFile(file)
+            Assert.Equal(format.Guid, written.RawFormat.Guid)
             Assert.Equal(size, written.Size)
         End Using
     End Sub
@@ -58,9 +56,9 @@ Public Class FileJobsTests
         ClickAndAnswer(main.picopenimage, picture, "Open")
         Dim saved As String = Path.Combine(folder, "converted.ico")
         ClickAndAnswer(main.picconverticon, saved, "Save")
-        AssertBmp(TempBmp(main), New Size(40, 30))
-        AssertBmp(saved, New Size(40, 30))
-        Assert.Equal(ImageFormat.Bmp.Guid, main.pic1.Image.RawFormat.Guid)
+        AssertWritten(TempBmp(main), ImageFormat.Bmp, New Size(40, 30))
+        AssertWritten(saved, ImageFormat.Icon, New Size(40, 30))
+        Assert.Equal(ImageFormat.Icon.Guid, main.pic1.Image.RawFormat.Guid)
     End Sub
 
     <Fact>
@@ -78,9 +76,9 @@ Public Class FileJobsTests
         ClickAndAnswer(main.lblopenicon, icon, "Open")
         Dim saved As String = Path.Combine(folder, "converted.png")
         ClickAndAnswer(main.lblconvertimage, saved, "Save")
-        AssertBmp(TempBmp(main), New Size(24, 24))
-        AssertBmp(saved, New Size(24, 24))
-        Assert.Equal(ImageFormat.Bmp.Guid, main.pic1.Image.RawFormat.Guid)
+        AssertWritten(TempBmp(main), ImageFormat.Bmp, New Size(24, 24))
+        AssertWritten(saved, ImageFormat.Png, New Size(24, 24))
+        Assert.Equal(ImageFormat.Png.Guid, main.pic1.Image.RawFormat.Guid)
     End Sub
 
     <Fact>

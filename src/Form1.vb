@@ -12,7 +12,9 @@ Public Class Form1
             ' image3.bmp.
             g = Label4.Text + 1
             Label4.Text = g
+            Dim shown As Image = pic1.Image
             pic1.Image = Image.FromFile(openicon.FileName)
+            shown?.Dispose()
 
         End If
     End Sub
@@ -21,7 +23,9 @@ Public Class Form1
         If saveicon.ShowDialog() = DialogResult.OK Then
             ' The picture passes through a BMP in the temp folder, with one file name for each
             ' opened picture.
+            ' Each image is disposed before the next replaces it, as it keeps its file locked.
             pic1.Image.Save(My.Computer.FileSystem.SpecialDirectories.MyPictures & "/AlveVexTemp/image" + Label4.Text + ".bmp", ImageFormat.Bmp)
+            pic1.Image.Dispose()
             pic1.Image = Image.FromFile(My.Computer.FileSystem.SpecialDirectories.MyPictures & "/AlveVexTemp/image" + Label4.Text + ".bmp")
             ' The file name's extension picks the format. A metafile has no encoder, so .emf and
             ' .wmf keep the image's own format, which after the reload above is BMP.
@@ -32,6 +36,7 @@ Public Class Form1
                 Case Else : pic1.Image.Save(saveicon.FileName)
             End Select
             ' Reloaded so the main box shows the file as written.
+            pic1.Image.Dispose()
             pic1.Image = Image.FromFile(saveicon.FileName)
 
         End If
@@ -74,7 +79,8 @@ Public Class Form1
             g = Label4.Text + 1
             Label4.Text = g
             ' Each box loads its own copy, and the previews stretch it to their fixed sizes of 16
-            ' to 96 pixels.
+            ' to 96 pixels. The copies shown before are disposed once the new ones are in.
+            Dim shown() As Image = {pic1.Image, pic16.Image, pic24.Image, pic32.Image, pic48.Image, pic64.Image, pic96.Image}
             pic1.Image = Image.FromFile(openpic.FileName.ToString)
             pic16.Image = Image.FromFile(openpic.FileName.ToString)
             pic24.Image = Image.FromFile(openpic.FileName.ToString)
@@ -82,6 +88,9 @@ Public Class Form1
             pic48.Image = Image.FromFile(openpic.FileName.ToString)
             pic64.Image = Image.FromFile(openpic.FileName.ToString)
             pic96.Image = Image.FromFile(openpic.FileName.ToString)
+            For Each old As Image In shown
+                old?.Dispose()
+            Next
 
         End If
     End Sub
@@ -94,12 +103,14 @@ Public Class Form1
         If savepic.ShowDialog() = DialogResult.OK Then
             ' Same round trip through a temp BMP as the conversion to an image.
             pic1.Image.Save(My.Computer.FileSystem.SpecialDirectories.MyPictures & "/AlveVexTemp/image" + Label4.Text + ".bmp", ImageFormat.Bmp)
+            pic1.Image.Dispose()
             pic1.Image = Image.FromFile(My.Computer.FileSystem.SpecialDirectories.MyPictures & "/AlveVexTemp/image" + Label4.Text + ".bmp")
             ' Written as an icon. An icon file gives each side in one byte, so a larger picture is
             ' stretched to fit, as the previews stretch it.
             Using file As New FileStream(savepic.FileName, FileMode.Create)
                 System.Drawing.Icon.FromHandle(New Bitmap(pic1.Image, Math.Min(pic1.Image.Width, 255), Math.Min(pic1.Image.Height, 255)).GetHicon()).Save(file)
             End Using
+            pic1.Image.Dispose()
             pic1.Image = Image.FromFile(savepic.FileName)
 
         End If

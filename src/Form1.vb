@@ -4,7 +4,7 @@ Imports Microsoft.VisualBasic.FileIO
 Imports System.Drawing.Imaging
 Public Class Form1
 
-    Private Sub Label6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblopenicon.Click, picopenicon.Click
+    Private Sub lblopenicon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblopenicon.Click, picopenicon.Click
         If openicon.ShowDialog() = DialogResult.OK Then
             Dim g As Integer
             ' Label4 is a hidden counter, and its text must stay numeric because it is converted
@@ -19,7 +19,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblconvertimage.Click, picconvertimage.Click
+    Private Sub lblconvertimage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblconvertimage.Click, picconvertimage.Click
         If saveicon.ShowDialog() = DialogResult.OK Then
             ' The picture passes through a BMP in the temp folder, with one file name for each
             ' opened picture.

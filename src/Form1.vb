@@ -6,12 +6,10 @@ Public Class Form1
 
     Private Sub lblopenicon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblopenicon.Click, picopenicon.Click
         If openicon.ShowDialog() = DialogResult.OK Then
-            Dim g As Integer
             ' Label4 is a hidden counter, and its text must stay numeric because it is converted
-            ' to an Integer here. Opening a third picture makes it "3", so the temp file is
+            ' to a number here. Opening a third picture makes it "3", so the temp file is
             ' image3.bmp.
-            g = Label4.Text + 1
-            Label4.Text = g
+            Label4.Text = Label4.Text + 1
             Dim shown As Image = pic1.Image
             pic1.Image = Image.FromFile(openicon.FileName)
             shown?.Dispose()
@@ -75,19 +73,17 @@ Public Class Form1
 
     Private Sub lblopenimage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblopenimage.Click, picopenimage.Click
         If openpic.ShowDialog() = DialogResult.OK Then
-            Dim g As Integer
-            g = Label4.Text + 1
-            Label4.Text = g
+            Label4.Text = Label4.Text + 1
             ' Each box loads its own copy, and the previews stretch it to their fixed sizes of 16
             ' to 96 pixels. The copies shown before are disposed once the new ones are in.
             Dim shown() As Image = {pic1.Image, pic16.Image, pic24.Image, pic32.Image, pic48.Image, pic64.Image, pic96.Image}
-            pic1.Image = Image.FromFile(openpic.FileName.ToString)
-            pic16.Image = Image.FromFile(openpic.FileName.ToString)
-            pic24.Image = Image.FromFile(openpic.FileName.ToString)
-            pic32.Image = Image.FromFile(openpic.FileName.ToString)
-            pic48.Image = Image.FromFile(openpic.FileName.ToString)
-            pic64.Image = Image.FromFile(openpic.FileName.ToString)
-            pic96.Image = Image.FromFile(openpic.FileName.ToString)
+            pic1.Image = Image.FromFile(openpic.FileName)
+            pic16.Image = Image.FromFile(openpic.FileName)
+            pic24.Image = Image.FromFile(openpic.FileName)
+            pic32.Image = Image.FromFile(openpic.FileName)
+            pic48.Image = Image.FromFile(openpic.FileName)
+            pic64.Image = Image.FromFile(openpic.FileName)
+            pic96.Image = Image.FromFile(openpic.FileName)
             For Each old As Image In shown
                 old?.Dispose()
             Next

@@ -104,7 +104,7 @@ Public Class Form1
             ' Written as an icon. An icon file gives each side in one byte, so a larger picture is
             ' stretched to fit, as the previews stretch it.
             Using file As New FileStream(savepic.FileName, FileMode.Create)
-                System.Drawing.Icon.FromHandle(New Bitmap(pic1.Image, Math.Min(pic1.Image.Width, 255), Math.Min(pic1.Image.Height, 255)).GetHicon()).Save(file)
+                System.Drawing.Icon.FromHandle(New Bitmap(pic1.Image, Math.Min(pic1.Image.Width, Byte.MaxValue), Math.Min(pic1.Image.Height, Byte.MaxValue)).GetHicon()).Save(file)
             End Using
             pic1.Image.Dispose()
             pic1.Image = Image.FromFile(savepic.FileName)
